@@ -1,0 +1,252 @@
+using System;
+using System.Runtime.CompilerServices;
+using System.Runtime.InteropServices;
+namespace SonicClickUltraButton {
+        /*順序と関数名、引数の型、引数は特に合ってないといけない*/ 
+        [ComImport, Guid("96B51F09-3CE1-4E12-AADF-5CCBD156C91C"), TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FHidden)]
+        public interface _SonicClickUltra {
+            [SpecialName]			
+            void _VtblGap7_482();			
+            [SpecialName]			
+            void _VtblGap582					();			
+            [SpecialName]			
+            void _VtblGap605					();			
+            [SpecialName]			
+            void _VtblGap608					();			
+            [SpecialName]			
+            void _VtblGap611					();			
+            [SpecialName]			
+            void _VtblGap646					();
+
+            [DispId(1610809435), MethodImpl(MethodImplOptions.InternalCall)]			
+            [return: MarshalAs(UnmanagedType.BStr)]			
+            string SaveButtonTheme				([In, MarshalAs(UnmanagedType.BStr), Optional]string FileName);			
+            [DispId(1610809436), MethodImpl(MethodImplOptions.InternalCall)]			
+            void LoadButtonTheme				([In, MarshalAs(UnmanagedType.BStr), Optional]string FileName, [In, MarshalAs(UnmanagedType.BStr), Optional]string ThemeString);			
+            [DispId(1610809437), MethodImpl(MethodImplOptions.InternalCall)]			
+            [return: MarshalAs(UnmanagedType.Struct)]			
+            object SaveButtonSettings			([In, MarshalAs(UnmanagedType.BStr), Optional]string FileName);			
+            [DispId(1610809438), MethodImpl(MethodImplOptions.InternalCall)]			
+            void LoadButtonSettings				([In, MarshalAs(UnmanagedType.BStr), Optional]string FileName, [In, MarshalAs(UnmanagedType.Struct), Optional]
+            object ButtonSettings);			
+            [DispId(1610809465), MethodImpl(MethodImplOptions.InternalCall)]			
+            void Refresh						();			
+            [DispId(1610809488), MethodImpl(MethodImplOptions.InternalCall)]			
+            void OLEDrag						();			
+            [DispId(1610809489), MethodImpl(MethodImplOptions.InternalCall)]			
+            [return: MarshalAs(UnmanagedType.BStr)]			
+            string ThemeName					([In]int ThemeNo = -1);		
+        };
+
+        [ClassInterface(ClassInterfaceType.None)]		
+        public sealed class __SonicClickUltra_SinkHelper			
+        {			
+            int m_dwCookie;			
+            SonicClickUltraButton._DSonicClickUltra_OLEStartDragEventHandler m_OLEStartDragDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_OLESetDataEventHandler m_OLESetDataDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_OLEGiveFeedbackEventHandler m_OLEGiveFeedbackDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_OLEDragOverEventHandler m_OLEDragOverDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_OLEDragDropEventHandler m_OLEDragDropDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_OLECompleteDragEventHandler m_OLECompleteDragDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_DrawAfterFinalRenderEventHandler m_DrawAfterFinalRenderDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_DrawBeforeFinalRenderEventHandler m_DrawBeforeFinalRenderDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_DrawAfterIconEventHandler m_DrawAfterIconDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_DrawBeforeIconEventHandler m_DrawBeforeIconDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_DrawBeforeBorderEventHandler m_DrawBeforeBorderDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_BeforeDrawEventHandler m_BeforeDrawDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_MouseWheelEventHandler m_MouseWheelDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_MiddleDblClickEventHandler m_MiddleDblClickDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_MiddleClickEventHandler m_MiddleClickDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_RightDblClickEventHandler m_RightDblClickDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_RightClickEventHandler m_RightClickDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_ArrowMouseUpEventHandler m_ArrowMouseUpDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_ArrowMouseDownEventHandler m_ArrowMouseDownDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_MouseOutEventHandler m_MouseOutDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_MouseInEventHandler m_MouseInDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_MouseUpEventHandler m_MouseUpDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_MouseMoveEventHandler m_MouseMoveDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_MouseDownEventHandler m_MouseDownDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_KeyUpEventHandler m_KeyUpDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_KeyPressEventHandler m_KeyPressDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_KeyDownEventHandler m_KeyDownDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_DblClickEventHandler m_DblClickDelegate;			
+            SonicClickUltraButton._DSonicClickUltra_ClickEventHandler m_ClickDelegate;			
+            public void OLEStartDrag(ref VBRUN.DataObject a, ref int b) {				
+                if(m_OLEStartDragDelegate != null)					
+                m_OLEStartDragDelegate.Invoke(ref a, ref b);				
+                return;				
+            }			
+            public void OLESetData(ref VBRUN.DataObject a, ref short b) {				
+                if(m_OLESetDataDelegate != null)					
+                m_OLESetDataDelegate.Invoke(ref a, ref b);				
+                return;				
+            }			
+            public void OLEGiveFeedback(ref int a, ref bool b) {				
+                if(m_OLEGiveFeedbackDelegate != null)					
+                m_OLEGiveFeedbackDelegate.Invoke(ref a, ref b);				
+                return;				
+            }			
+            public void OLEDragOver(ref VBRUN.DataObject a, ref int b, ref short c, ref short d, ref float e, ref float f, ref short g) {				
+                if(m_OLEDragOverDelegate != null)					
+                m_OLEDragOverDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g);				
+                return;				
+            }			
+            public void OLEDragDrop(ref VBRUN.DataObject a, ref int b, ref short c, ref short d, ref float e, ref float f) {				
+                if(m_OLEDragDropDelegate != null)					
+                m_OLEDragDropDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f);				
+                return;				
+            }			
+            public void OLECompleteDrag(ref int a) {				
+                if(m_OLECompleteDragDelegate != null)					
+                m_OLECompleteDragDelegate.Invoke(ref a);				
+                return;				
+            }			
+            public void DrawAfterFinalRender(ref int a, ref int b, ref int c, ref int d, ref int e, ref int f, ref int g, ref int h, ref int i, ref ButtonStatesSC j) {				
+                if(m_DrawAfterFinalRenderDelegate != null)					
+                m_DrawAfterFinalRenderDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g, ref h, ref i, ref j);				
+                return;				
+            }			
+            public void DrawBeforeFinalRender(ref int a, ref int b, ref int c, ref int d, ref int e, ref int f, ref int g, ref int h, ref int i, ref ButtonStatesSC j) {				
+                if(m_DrawBeforeFinalRenderDelegate != null)					
+                m_DrawBeforeFinalRenderDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g, ref h, ref i, ref j);				
+                return;				
+            }			
+            public void DrawAfterIcon(ref int a, ref int b, ref int c, ref int d, ref int e, ref int f, ref int g, ref int h, ref int i, ref ButtonStatesSC j) {				
+                if(m_DrawAfterIconDelegate != null)					
+                m_DrawAfterIconDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g, ref h, ref i, ref j);				
+                return;				
+            }			
+            public void DrawBeforeIcon(ref int a, ref int b, ref int c, ref int d, ref int e, ref int f, ref int g, ref int h, ref int i, ref ButtonStatesSC j) {				
+                if(m_DrawBeforeIconDelegate != null)					
+                m_DrawBeforeIconDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g, ref h, ref i, ref j);				
+                return;				
+            }			
+            public void DrawBeforeBorder(ref int a, ref int b, ref int c, ref int d, ref int e, ref ButtonStatesSC f) {				
+                if(m_DrawBeforeBorderDelegate != null)					
+                m_DrawBeforeBorderDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f);				
+                return;				
+            }			
+            public void BeforeDraw(ref int a, ref int b, ref int c, ref int d, ref int e, ref ButtonStatesSC f) {				
+                if(m_BeforeDrawDelegate != null)					
+                m_BeforeDrawDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f);				
+                return;				
+            }			
+            public void MouseWheel(ref bool a, ref short b, ref short c, ref int d, ref int e) {				
+                if(m_MouseWheelDelegate != null)					
+                m_MouseWheelDelegate.Invoke(ref a, ref b, ref c, ref d, ref e);				
+                return;				
+            }			
+            public void MiddleDblClick() {				
+                if(m_MiddleDblClickDelegate != null)					
+                m_MiddleDblClickDelegate.Invoke();				
+                return;				
+            }			
+            public void MiddleClick() {				
+                if(m_MiddleClickDelegate != null)					
+                m_MiddleClickDelegate.Invoke();				
+                return;				
+            }			
+            public void RightDblClick() {				
+                if(m_RightDblClickDelegate != null)					
+                m_RightDblClickDelegate.Invoke();				
+                return;				
+            }			
+            public void RightClick() {				
+                if(m_RightClickDelegate != null)					
+                m_RightClickDelegate.Invoke();				
+                return;				
+            }			
+            public void ArrowMouseUp(ref short a, ref short b, ref float c, ref float d) {				
+                if(m_ArrowMouseUpDelegate != null)					
+                m_ArrowMouseUpDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                return;				
+            }			
+            public void ArrowMouseDown(ref short a, ref short b, ref float c, ref float d) {				
+                if(m_ArrowMouseDownDelegate != null)					
+                m_ArrowMouseDownDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                return;				
+            }			
+            public void MouseOut() {				
+                if(m_MouseOutDelegate != null)					
+                m_MouseOutDelegate.Invoke();				
+                return;				
+            }			
+            public void MouseIn() {				
+                if(m_MouseInDelegate != null)					
+                m_MouseInDelegate.Invoke();				
+                return;				
+            }			
+            public void MouseUp(ref short a, ref short b, ref float c, ref float d) {				
+                if(m_MouseUpDelegate != null)					
+                m_MouseUpDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                return;				
+            }			
+            public void MouseMove(ref short a, ref short b, ref float c, ref float d) {				
+                if(m_MouseMoveDelegate != null)					
+                m_MouseMoveDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                return;				
+            }			
+            public void MouseDown(ref short a, ref short b, ref float c, ref float d) {				
+                if(m_MouseDownDelegate != null)					
+                m_MouseDownDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                return;				
+            }			
+            public void KeyUp(ref short a, ref short b) {				
+                if(m_KeyUpDelegate != null)					
+                m_KeyUpDelegate.Invoke(ref a, ref b);				
+                return;				
+            }			
+            public void KeyPress(ref short a) {				
+                if(m_KeyPressDelegate != null)					
+                m_KeyPressDelegate.Invoke(ref a);				
+                return;				
+            }			
+            public void KeyDown(ref short a, ref short b) {				
+                if(m_KeyDownDelegate != null)					
+                m_KeyDownDelegate.Invoke(ref a, ref b);				
+                return;				
+            }			
+            public void  DblClick() {				
+                if(m_DblClickDelegate != null)					
+                m_DblClickDelegate.Invoke();				
+                return;				
+            }			
+            public void  Click() {				
+                if(m_ClickDelegate != null)					
+                m_ClickDelegate.Invoke();				
+                return;				
+            }						
+            internal __SonicClickUltra_SinkHelper() {
+                m_dwCookie = 0;				
+                m_OLEStartDragDelegate = null;				
+                m_OLESetDataDelegate = null;				
+                m_OLEGiveFeedbackDelegate = null;				
+                m_OLEDragOverDelegate = null;				
+                m_OLEDragDropDelegate = null;				
+                m_OLECompleteDragDelegate = null;				
+                m_DrawAfterFinalRenderDelegate = null;				
+                m_DrawBeforeFinalRenderDelegate = null;				
+                m_DrawAfterIconDelegate = null;				
+                m_DrawBeforeIconDelegate = null;				
+                m_DrawBeforeBorderDelegate = null;				
+                m_BeforeDrawDelegate = null;				
+                m_MouseWheelDelegate = null;				
+                m_MiddleDblClickDelegate = null;				
+                m_MiddleClickDelegate = null;				
+                m_RightDblClickDelegate = null;				
+                m_RightClickDelegate = null;				
+                m_ArrowMouseUpDelegate = null;				
+                m_ArrowMouseDownDelegate = null;				
+                m_MouseOutDelegate = null;				
+                m_MouseInDelegate = null;				
+                m_MouseUpDelegate = null;				
+                m_MouseMoveDelegate = null;				
+                m_MouseDownDelegate = null;				
+                m_KeyUpDelegate = null;				
+                m_KeyPressDelegate = null;				
+                m_KeyDownDelegate = null;				
+                m_DblClickDelegate = null;				
+                m_ClickDelegate = null;				
+            }
+        }	
+}
