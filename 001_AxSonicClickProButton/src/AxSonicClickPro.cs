@@ -6,6 +6,7 @@ namespace AxSonicClickProButton
     using System.Runtime.InteropServices; // ComAliasName... 
     using System.Windows.Forms; // AxHost
     using stdole; // StdFont
+    using Font = System.Drawing.Font; // stdole has a Font too
 
     #pragma warning disable CS0067  // The event is never used
     #pragma warning disable CS0169  // The field is never used

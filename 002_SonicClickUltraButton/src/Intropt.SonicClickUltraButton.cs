@@ -39,38 +39,38 @@ namespace SonicClickUltraButton {
         };
 
         [ClassInterface(ClassInterfaceType.None)]		
-        public sealed class __SonicClickUltra_SinkHelper			
+        public sealed class __SonicClickUltra_SinkHelper : __SonicClickUltra
         {			
-            int m_dwCookie;			
-            SonicClickUltraButton._DSonicClickUltra_OLEStartDragEventHandler m_OLEStartDragDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_OLESetDataEventHandler m_OLESetDataDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_OLEGiveFeedbackEventHandler m_OLEGiveFeedbackDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_OLEDragOverEventHandler m_OLEDragOverDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_OLEDragDropEventHandler m_OLEDragDropDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_OLECompleteDragEventHandler m_OLECompleteDragDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_DrawAfterFinalRenderEventHandler m_DrawAfterFinalRenderDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_DrawBeforeFinalRenderEventHandler m_DrawBeforeFinalRenderDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_DrawAfterIconEventHandler m_DrawAfterIconDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_DrawBeforeIconEventHandler m_DrawBeforeIconDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_DrawBeforeBorderEventHandler m_DrawBeforeBorderDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_BeforeDrawEventHandler m_BeforeDrawDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_MouseWheelEventHandler m_MouseWheelDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_MiddleDblClickEventHandler m_MiddleDblClickDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_MiddleClickEventHandler m_MiddleClickDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_RightDblClickEventHandler m_RightDblClickDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_RightClickEventHandler m_RightClickDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_ArrowMouseUpEventHandler m_ArrowMouseUpDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_ArrowMouseDownEventHandler m_ArrowMouseDownDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_MouseOutEventHandler m_MouseOutDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_MouseInEventHandler m_MouseInDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_MouseUpEventHandler m_MouseUpDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_MouseMoveEventHandler m_MouseMoveDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_MouseDownEventHandler m_MouseDownDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_KeyUpEventHandler m_KeyUpDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_KeyPressEventHandler m_KeyPressDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_KeyDownEventHandler m_KeyDownDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_DblClickEventHandler m_DblClickDelegate;			
-            SonicClickUltraButton._DSonicClickUltra_ClickEventHandler m_ClickDelegate;			
+            internal int m_dwCookie;			
+            internal SonicClickUltraButton.__SonicClickUltra_OLEStartDragEventHandler m_OLEStartDragDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_OLESetDataEventHandler m_OLESetDataDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_OLEGiveFeedbackEventHandler m_OLEGiveFeedbackDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_OLEDragOverEventHandler m_OLEDragOverDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_OLEDragDropEventHandler m_OLEDragDropDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_OLECompleteDragEventHandler m_OLECompleteDragDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_DrawAfterFinalRenderEventHandler m_DrawAfterFinalRenderDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_DrawBeforeFinalRenderEventHandler m_DrawBeforeFinalRenderDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_DrawAfterIconEventHandler m_DrawAfterIconDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_DrawBeforeIconEventHandler m_DrawBeforeIconDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_DrawBeforeBorderEventHandler m_DrawBeforeBorderDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_BeforeDrawEventHandler m_BeforeDrawDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_MouseWheelEventHandler m_MouseWheelDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_MiddleDblClickEventHandler m_MiddleDblClickDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_MiddleClickEventHandler m_MiddleClickDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_RightDblClickEventHandler m_RightDblClickDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_RightClickEventHandler m_RightClickDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_ArrowMouseUpEventHandler m_ArrowMouseUpDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_ArrowMouseDownEventHandler m_ArrowMouseDownDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_MouseOutEventHandler m_MouseOutDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_MouseInEventHandler m_MouseInDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_MouseUpEventHandler m_MouseUpDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_MouseMoveEventHandler m_MouseMoveDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_MouseDownEventHandler m_MouseDownDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_KeyUpEventHandler m_KeyUpDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_KeyPressEventHandler m_KeyPressDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_KeyDownEventHandler m_KeyDownDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_DblClickEventHandler m_DblClickDelegate;			
+            internal SonicClickUltraButton.__SonicClickUltra_ClickEventHandler m_ClickDelegate;			
             public void OLEStartDrag(ref VBRUN.DataObject a, ref int b) {				
                 if(m_OLEStartDragDelegate != null)					
                 m_OLEStartDragDelegate.Invoke(ref a, ref b);				
