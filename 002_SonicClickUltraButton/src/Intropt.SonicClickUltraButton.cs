@@ -39,7 +39,7 @@ namespace SonicClickUltraButton {
         };
 
         [ClassInterface(ClassInterfaceType.None)]		
-        public sealed class __SonicClickUltra_SinkHelper : __SonicClickUltra
+        public sealed class __SonicClickUltra_SinkHelper : __SonicClickUltra			
         {			
             internal int m_dwCookie;			
             internal SonicClickUltraButton.__SonicClickUltra_OLEStartDragEventHandler m_OLEStartDragDelegate;			
