@@ -70,6 +70,7 @@ public class UltraEventProviderTests : IDisposable
     [Fact]
     public void RemovingAHandlerNeverAddedChangesNothing()
     {
+        Call("remove_Click", new __SonicClickUltra_ClickEventHandler(Counted)); // nothing added yet
         Call("add_Click", new __SonicClickUltra_ClickEventHandler(Counted));
         Call("remove_Click", new __SonicClickUltra_ClickEventHandler(() => clicks += 100));
         Call("remove_MouseIn", new __SonicClickUltra_MouseInEventHandler(Counted));
@@ -87,6 +88,7 @@ public class UltraEventProviderTests : IDisposable
         Call("remove_Click", handler);
 
         Assert.Null(field.GetValue(provider));
+        Call("remove_Click", handler); // once more, with no list left
         Call("add_Click", handler);
         Assert.NotSame(first, field.GetValue(provider));
         User.Clicks(control);
