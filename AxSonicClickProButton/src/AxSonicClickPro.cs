@@ -99,7 +99,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_ArrowColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_ArrowColor = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_ArrowColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -243,7 +243,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_BorderColor1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_BorderColor1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_BorderColor1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -268,7 +268,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_BorderColor2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_BorderColor2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_BorderColor2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -341,7 +341,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_ButtonColorDown1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_ButtonColorDown1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_ButtonColorDown1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -365,7 +365,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_ButtonColorDown2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_ButtonColorDown2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_ButtonColorDown2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -390,7 +390,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_ButtonColorExtra1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_ButtonColorExtra1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_ButtonColorExtra1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -415,7 +415,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_ButtonColorExtra2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_ButtonColorExtra2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_ButtonColorExtra2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -440,7 +440,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_ButtonColorNormal1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_ButtonColorNormal1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_ButtonColorNormal1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -465,7 +465,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_ButtonColorNormal2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_ButtonColorNormal2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_ButtonColorNormal2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -489,7 +489,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_ButtonColorOver1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_ButtonColorOver1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_ButtonColorOver1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -514,7 +514,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_ButtonColorOver2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_ButtonColorOver2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_ButtonColorOver2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -851,7 +851,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_CaptionColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_CaptionColor = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_CaptionColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -900,7 +900,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_CaptionEffectColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_CaptionEffectColor = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_CaptionEffectColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -1328,7 +1328,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("z_MaskColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.z_MaskColor = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.z_MaskColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2186,7 +2186,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("ArrowColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ArrowColor = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.ArrowColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2326,7 +2326,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("BorderColor1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.BorderColor1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.BorderColor1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2350,7 +2350,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("BorderColor2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.BorderColor2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.BorderColor2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2420,7 +2420,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColorDown1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ButtonColorDown1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.ButtonColorDown1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2444,7 +2444,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColorDown2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ButtonColorDown2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.ButtonColorDown2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2468,7 +2468,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColorExtra1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ButtonColorExtra1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.ButtonColorExtra1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2492,7 +2492,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColorExtra2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ButtonColorExtra2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.ButtonColorExtra2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2516,7 +2516,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColorNormal1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ButtonColorNormal1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.ButtonColorNormal1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2540,7 +2540,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColorNormal2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ButtonColorNormal2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.ButtonColorNormal2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2564,7 +2564,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColorOver1", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ButtonColorOver1 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.ButtonColorOver1 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2588,7 +2588,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("ButtonColorOver2", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.ButtonColorOver2 = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.ButtonColorOver2 = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2911,7 +2911,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("CaptionColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.CaptionColor = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.CaptionColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2958,7 +2958,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("CaptionEffectColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.CaptionEffectColor = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.CaptionEffectColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -2974,7 +2974,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("CaptionFont", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return (Font)AxHost.GetFontFromIFont(this.ocx.CaptionFont);
+                return AxHost.GetFontFromIFont(this.ocx.CaptionFont);
             }
             set
             {
@@ -3420,7 +3420,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("MaskColor", AxHost.ActiveXInvokeKind.PropertySet);
                 }
-                this.ocx.MaskColor = (uint)AxHost.GetOleColorFromColor(value);
+                this.ocx.MaskColor = AxHost.GetOleColorFromColor(value);
             }
         }
 
@@ -3505,7 +3505,7 @@ namespace AxSonicClickProButton
                 {
                     throw new AxHost.InvalidActiveXStateException("MouseIcon", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
-                return (Image)AxHost.GetPictureFromIPicture(this.ocx.MouseIcon);
+                return AxHost.GetPictureFromIPicture(this.ocx.MouseIcon);
             }
             set
             {
@@ -4312,8 +4312,7 @@ namespace AxSonicClickProButton
             Type type = typeof(SonicClickProButton._SonicClickPro);
             System.Reflection.MethodInfo methodInfo = type.GetMethod("LoadImageFromFile");
             args = new object[] { picType, System.Reflection.Missing.Value };
-            bool returnVal = (bool)methodInfo.Invoke(this.ocx, args);
-            return returnVal;
+            return (bool)methodInfo.Invoke(this.ocx, args);
         }
 
 
@@ -4324,7 +4323,7 @@ namespace AxSonicClickProButton
                 throw new AxHost.InvalidActiveXStateException("LoadImageFromFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            return (bool)this.ocx.LoadImageFromFile(picType, picFile);
+            return this.ocx.LoadImageFromFile(picType, picFile);
         }
 
 
@@ -4335,7 +4334,7 @@ namespace AxSonicClickProButton
                 throw new AxHost.InvalidActiveXStateException("LoadImageFromStdPicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            return (bool)this.ocx.LoadImageFromStdPicture(picType, ref objPicture);
+            return this.ocx.LoadImageFromStdPicture(picType, ref objPicture);
         }
 
 
@@ -4346,7 +4345,7 @@ namespace AxSonicClickProButton
                 throw new AxHost.InvalidActiveXStateException("LoadImageFromByteArray", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            return (bool)this.ocx.LoadImageFromByteArray(picType, ref imgArray);
+            return this.ocx.LoadImageFromByteArray(picType, ref imgArray);
         }
 
         public virtual void SaveImageToByteArray(SonicClickProButton.PicTypeSC picType, ref Array imgArray)
@@ -4367,7 +4366,7 @@ namespace AxSonicClickProButton
                 throw new AxHost.InvalidActiveXStateException("LoadImageByHandle", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            return (bool)this.ocx.LoadImageByHandle(picType, imageHandle);
+            return this.ocx.LoadImageByHandle(picType, imageHandle);
         }
 
 
@@ -4378,7 +4377,7 @@ namespace AxSonicClickProButton
                 throw new AxHost.InvalidActiveXStateException("ThemeName", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            return (string)this.ocx.ThemeName(-1);
+            return this.ocx.ThemeName(-1);
         }
 
 
@@ -4389,7 +4388,7 @@ namespace AxSonicClickProButton
                 throw new AxHost.InvalidActiveXStateException("ThemeName", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            return (string)this.ocx.ThemeName(themeNo);
+            return this.ocx.ThemeName(themeNo);
         }
 
 
@@ -4460,7 +4459,7 @@ namespace AxSonicClickProButton
                 throw new AxHost.InvalidActiveXStateException("LoadButtonSettings", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            this.ocx.LoadButtonSettings(fileName, (object)buttonSettings);
+            this.ocx.LoadButtonSettings(fileName, buttonSettings);
         }
 
 
@@ -4475,8 +4474,7 @@ namespace AxSonicClickProButton
             Type type = typeof(SonicClickProButton._SonicClickPro);
             System.Reflection.MethodInfo methodInfo = type.GetMethod("SaveButtonSettings");
             args = new object[] { System.Reflection.Missing.Value };
-            Object returnVal = (Object)methodInfo.Invoke(this.ocx, args);
-            return returnVal;
+            return methodInfo.Invoke(this.ocx, args);
         }
 
 
@@ -4487,7 +4485,7 @@ namespace AxSonicClickProButton
                 throw new AxHost.InvalidActiveXStateException("SaveButtonSettings", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            return (Object)this.ocx.SaveButtonSettings(fileName);
+            return this.ocx.SaveButtonSettings(fileName);
         }
 
 
@@ -4528,8 +4526,7 @@ namespace AxSonicClickProButton
             Type type = typeof(SonicClickProButton._SonicClickPro);
             System.Reflection.MethodInfo methodInfo = type.GetMethod("SaveButtonTheme");
             args = new object[] { System.Reflection.Missing.Value };
-            string returnVal = (string)methodInfo.Invoke(this.ocx, args);
-            return returnVal;
+            return (string)methodInfo.Invoke(this.ocx, args);
         }
 
 
@@ -4540,7 +4537,7 @@ namespace AxSonicClickProButton
                 throw new AxHost.InvalidActiveXStateException("SaveButtonTheme", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
 
-            return (string)this.ocx.SaveButtonTheme(fileName);
+            return this.ocx.SaveButtonTheme(fileName);
         }
 
 
