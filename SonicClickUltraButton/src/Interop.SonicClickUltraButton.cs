@@ -27,19 +27,19 @@ namespace SonicClickUltraButton
         private void Init()
         {
             System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
-            System.Guid TempGUID;
+            System.Guid eventInterfaceId;
             // These 16 bytes are the interface ID of the outgoing event interface, in the byte
             // layout the Guid(byte[]) constructor reads. That constructor throws unless the array
             // holds exactly 16 bytes.
-            byte[] Tempbyte = { 0xe, 0x55, 0xb5, 0x46, 0x1a, 0xe6, 0xbf, 0x47, 0xbd, 0xad, 0x9a, 0x9, 0xe9, 0xd1, 0x56, 0x38 };
-            TempGUID = new System.Guid((byte[])Tempbyte);
+            byte[] eventInterfaceIdBytes = { 0xe, 0x55, 0xb5, 0x46, 0x1a, 0xe6, 0xbf, 0x47, 0xbd, 0xad, 0x9a, 0x9, 0xe9, 0xd1, 0x56, 0x38 };
+            eventInterfaceId = new System.Guid(eventInterfaceIdBytes);
             // Asks the container for the connection point that serves that interface ID. If this
             // call throws, neither shared field below has been set, so m_ConnectionPoint stays
             // null and the next add_ call tries the lookup again.
-            m_ConnectionPointContainer.FindConnectionPoint(ref TempGUID, out tempConnectionPoint);
+            m_ConnectionPointContainer.FindConnectionPoint(ref eventInterfaceId, out tempConnectionPoint);
             // Every add_ and remove_ method works through this one connection point, whichever
             // event it handles.
-            m_ConnectionPoint = (System.Runtime.InteropServices.UCOMIConnectionPoint)tempConnectionPoint;
+            m_ConnectionPoint = tempConnectionPoint;
             // A fresh list that will hold one sink helper per registered handler, across all
             // events. A remove_ method sets it back to null when it removes the last helper.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -61,27 +61,25 @@ namespace SonicClickUltraButton
                 // connection point. In both cases Init looks it up again and starts a new list.
                 // Because the lock is held here, two threads cannot both see null and both run
                 // Init.
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 // A new helper per handler gives each registration its own cookie. That is what
                 // lets remove_OLEStartDrag unadvise one handler without touching the others.
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
                 // Advise hands the helper to the control as an event sink and returns the cookie
                 // that identifies this connection. If Advise throws, the helper is never added to
                 // the list, and the finally block still releases the lock.
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
                 // The cookie is kept on the helper because Unadvise needs the same value to end
                 // this connection later.
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 // This is the field remove_OLEStartDrag compares against. Its loop passes over any
                 // helper whose OLEStartDrag field is null.
                 helper.m_OLEStartDragDelegate = handler;
                 // The list is the only record of live cookies. A helper that was advised but is
                 // missing from this list could not be unadvised by any remove_ method.
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -124,7 +122,7 @@ namespace SonicClickUltraButton
                         // is called. The equality test then picks the first helper holding an
                         // equal delegate. For example, if h was added twice, the earlier copy at
                         // the lower index is removed first.
-                        if (helper.m_OLEStartDragDelegate != null && ((System.Delegate)helper.m_OLEStartDragDelegate).Equals((object)handler))
+                        if (helper.m_OLEStartDragDelegate != null && helper.m_OLEStartDragDelegate.Equals(handler))
                         {
                             // The helper leaves the list before Unadvise runs, so it is gone from
                             // the list even if Unadvise then throws.
@@ -140,7 +138,7 @@ namespace SonicClickUltraButton
                             {
                                 // ReleaseComObject drops this wrapper's reference on the COM
                                 // connection point once no helper remains registered.
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 // With both fields null, the next add_ call for any event sees
                                 // m_ConnectionPoint null and runs Init, which builds a new list.
@@ -171,7 +169,7 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     // Runs only on the first registration after construction, or after the list
                     // was emptied. A provider that has just lost its last handler looks up the
@@ -179,13 +177,11 @@ namespace SonicClickUltraButton
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
                 // Helper and cookie are stored together in the list, so the matching remove can
                 // unadvise the connection without asking the control anything.
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_OLESetDataDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -212,7 +208,7 @@ namespace SonicClickUltraButton
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
                         // The null check comes first, so Equals is only ever called on a delegate
                         // that is present.
-                        if (helper.m_OLESetDataDelegate != null && ((System.Delegate)helper.m_OLESetDataDelegate).Equals((object)handler))
+                        if (helper.m_OLESetDataDelegate != null && helper.m_OLESetDataDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -221,7 +217,7 @@ namespace SonicClickUltraButton
                             // keeps the connection point in place.
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -246,20 +242,18 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                // The out cookie starts at default(int), which is 0, and is replaced by whatever
-                // value Advise returns.
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                // The helper's cookie starts at 0, as its constructor sets it, and is replaced by
+                // whatever value Advise returns.
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_OLEGiveFeedbackDelegate = handler;
                 // ArrayList.Add appends, so helpers sit in registration order. That is the order
                 // in which the remove loops search.
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -286,13 +280,13 @@ namespace SonicClickUltraButton
                         // Example: handler h is registered once, at index 2 among five helpers.
                         // Indices 0 and 1 fail this test, index 2 matches, and count 5 keeps the
                         // connection point after the removal.
-                        if (helper.m_OLEGiveFeedbackDelegate != null && ((System.Delegate)helper.m_OLEGiveFeedbackDelegate).Equals((object)handler))
+                        if (helper.m_OLEGiveFeedbackDelegate != null && helper.m_OLEGiveFeedbackDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 // The list is dropped along with the connection point, and Init
                                 // replaces both on the next add.
@@ -319,18 +313,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
                 // Once Advise has returned, the control holds the helper as a sink for this
                 // connection until Unadvise is called with the same cookie.
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_OLEDragOverDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -354,7 +346,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_OLEDragOverDelegate != null && ((System.Delegate)helper.m_OLEDragOverDelegate).Equals((object)handler))
+                        if (helper.m_OLEDragOverDelegate != null && helper.m_OLEDragOverDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             // Ends only the matched connection. Every other helper keeps its
@@ -365,7 +357,7 @@ namespace SonicClickUltraButton
                             // add of any kind starts over with Init.
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -390,18 +382,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_OLEDragDropDelegate = handler;
                 // If Advise threw above, this line is never reached, so the list holds only
                 // helpers whose Advise call returned.
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -427,13 +417,13 @@ namespace SonicClickUltraButton
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
                         // Matching only the OLEDragDrop field means an equal delegate registered
                         // for a different event is never removed by this method.
-                        if (helper.m_OLEDragDropDelegate != null && ((System.Delegate)helper.m_OLEDragDropDelegate).Equals((object)handler))
+                        if (helper.m_OLEDragDropDelegate != null && helper.m_OLEDragDropDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 // After this, the list is null until the next add_ runs Init.
                                 m_aEventSinkHelpers = null;
@@ -459,18 +449,15 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                // The (object) cast makes this a plain reference comparison with null.
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 // Only this event's delegate field is assigned on the new helper.
                 helper.m_OLECompleteDragDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -495,7 +482,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_OLECompleteDragDelegate != null && ((System.Delegate)helper.m_OLECompleteDragDelegate).Equals((object)handler))
+                        if (helper.m_OLECompleteDragDelegate != null && helper.m_OLECompleteDragDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             // The cookie passed here is the one Advise returned in
@@ -504,7 +491,7 @@ namespace SonicClickUltraButton
                             if (count <= 1)
                             {
                                 // Runs only when this removal emptied the list.
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -529,18 +516,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
                 // The helper is passed as object; the interop layer exposes it to the control as
                 // the sink for this connection.
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_DrawAfterFinalRenderDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -566,7 +551,7 @@ namespace SonicClickUltraButton
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
                         // Helpers added through any other add_ method are passed over here unless
                         // their DrawAfterFinalRender field holds an equal delegate.
-                        if (helper.m_DrawAfterFinalRenderDelegate != null && ((System.Delegate)helper.m_DrawAfterFinalRenderDelegate).Equals((object)handler))
+                        if (helper.m_DrawAfterFinalRenderDelegate != null && helper.m_DrawAfterFinalRenderDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -574,7 +559,7 @@ namespace SonicClickUltraButton
                             {
                                 // Releases the wrapper only after Unadvise, so the last connection
                                 // is ended while the connection point is still usable.
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -601,18 +586,16 @@ namespace SonicClickUltraButton
             {
                 // Each cycle of first add to last remove gets its own lookup of the connection
                 // point and its own list.
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_DrawBeforeFinalRenderDelegate = handler;
                 // From here on, the matching remove can find this helper by its
                 // DrawBeforeFinalRender delegate.
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -636,7 +619,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_DrawBeforeFinalRenderDelegate != null && ((System.Delegate)helper.m_DrawBeforeFinalRenderDelegate).Equals((object)handler))
+                        if (helper.m_DrawBeforeFinalRenderDelegate != null && helper.m_DrawBeforeFinalRenderDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             // If this throws, the lock is still released by the finally block, and
@@ -644,7 +627,7 @@ namespace SonicClickUltraButton
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -673,17 +656,15 @@ namespace SonicClickUltraButton
             {
                 // Example: the first add on a new provider finds the field null and runs Init. A
                 // second add finds it set and goes straight to creating its helper.
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
                 // Each registration gets its own cookie from Advise.
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_DrawAfterIconDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -709,7 +690,7 @@ namespace SonicClickUltraButton
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
                         // A delegate equal to handler but stored in another event's field does not
                         // match here.
-                        if (helper.m_DrawAfterIconDelegate != null && ((System.Delegate)helper.m_DrawAfterIconDelegate).Equals((object)handler))
+                        if (helper.m_DrawAfterIconDelegate != null && helper.m_DrawAfterIconDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -718,7 +699,7 @@ namespace SonicClickUltraButton
                             // released and both fields become null.
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -743,18 +724,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
                 // A failure here leaves the new helper unreferenced, because it is added to the
                 // list only after Advise returns.
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_DrawBeforeIconDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -778,7 +757,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_DrawBeforeIconDelegate != null && ((System.Delegate)helper.m_DrawBeforeIconDelegate).Equals((object)handler))
+                        if (helper.m_DrawBeforeIconDelegate != null && helper.m_DrawBeforeIconDelegate.Equals(handler))
                         {
                             // Removing by index shifts later helpers down by one. That does not
                             // matter here, because the loop ends right after.
@@ -786,7 +765,7 @@ namespace SonicClickUltraButton
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -810,17 +789,15 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
                 // The cookie stays with this helper for its whole life in the list.
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_DrawBeforeBorderDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -848,13 +825,13 @@ namespace SonicClickUltraButton
                         // helper with h], and handler is h. Index 0 holds g, which is not equal,
                         // so the loop moves on and removes index 1. count 2 means the connection
                         // point is kept.
-                        if (helper.m_DrawBeforeBorderDelegate != null && ((System.Delegate)helper.m_DrawBeforeBorderDelegate).Equals((object)handler))
+                        if (helper.m_DrawBeforeBorderDelegate != null && helper.m_DrawBeforeBorderDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -879,18 +856,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_BeforeDrawDelegate = handler;
                 // Appending keeps this helper findable by remove_BeforeDraw and keeps its cookie
                 // available for Unadvise.
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -915,13 +890,13 @@ namespace SonicClickUltraButton
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
                         // Both conditions must hold: the field is set and it equals handler.
-                        if (helper.m_BeforeDrawDelegate != null && ((System.Delegate)helper.m_BeforeDrawDelegate).Equals((object)handler))
+                        if (helper.m_BeforeDrawDelegate != null && helper.m_BeforeDrawDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 // Dropping the list here means any later add starts from an empty
                                 // list created by Init.
@@ -948,18 +923,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                // Advise returns the cookie through its out parameter, and that value is written
-                // onto the helper on the next line.
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                // Advise returns the cookie through its out parameter, straight into the helper's
+                // cookie field.
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_MouseWheelDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -983,7 +956,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_MouseWheelDelegate != null && ((System.Delegate)helper.m_MouseWheelDelegate).Equals((object)handler))
+                        if (helper.m_MouseWheelDelegate != null && helper.m_MouseWheelDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             // Ends the control's connection to this helper only; the shared
@@ -991,7 +964,7 @@ namespace SonicClickUltraButton
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1015,18 +988,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     // Init runs inside the lock, so the list and the connection point it sets are
                     // never seen half-built by another add_ or remove_ call.
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_MiddleDblClickDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1052,13 +1023,13 @@ namespace SonicClickUltraButton
                         // Example: the list holds three helpers, none for MiddleDblClick. All
                         // three fail the null test, the index reaches 3 and the loop ends without
                         // a removal.
-                        if (helper.m_MiddleDblClickDelegate != null && ((System.Delegate)helper.m_MiddleDblClickDelegate).Equals((object)handler))
+                        if (helper.m_MiddleDblClickDelegate != null && helper.m_MiddleDblClickDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1082,18 +1053,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_MiddleClickDelegate = handler;
                 // The list now holds one more helper than before this call, whatever event the
                 // other helpers serve.
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1117,13 +1086,13 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_MiddleClickDelegate != null && ((System.Delegate)helper.m_MiddleClickDelegate).Equals((object)handler))
+                        if (helper.m_MiddleClickDelegate != null && helper.m_MiddleClickDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 // The next add after this sees a null connection point and
                                 // rebuilds both fields.
@@ -1149,18 +1118,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
                 // Storing the cookie before the helper enters the list means every listed helper
                 // carries the cookie of its own connection.
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_RightDblClickDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1184,15 +1151,14 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        // The cast to System.Delegate makes this use Delegate.Equals, which
-                        // compares target and method.
-                        if (helper.m_RightDblClickDelegate != null && ((System.Delegate)helper.m_RightDblClickDelegate).Equals((object)handler))
+                        // Delegate equality compares target and method.
+                        if (helper.m_RightDblClickDelegate != null && helper.m_RightDblClickDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1217,18 +1183,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 // Only the RightClick field is set, so remove_RightClick is the only remove_
                 // method that can match this helper.
                 helper.m_RightClickDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1251,7 +1215,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_RightClickDelegate != null && ((System.Delegate)helper.m_RightClickDelegate).Equals((object)handler))
+                        if (helper.m_RightClickDelegate != null && helper.m_RightClickDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -1259,7 +1223,7 @@ namespace SonicClickUltraButton
                             // was the last one.
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1283,17 +1247,15 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                // The helper must be advised before its cookie can be recorded on the next line.
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                // The helper's cookie is recorded by the Advise call itself.
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_ArrowMouseUpDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1316,7 +1278,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_ArrowMouseUpDelegate != null && ((System.Delegate)helper.m_ArrowMouseUpDelegate).Equals((object)handler))
+                        if (helper.m_ArrowMouseUpDelegate != null && helper.m_ArrowMouseUpDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -1324,7 +1286,7 @@ namespace SonicClickUltraButton
                             {
                                 // The wrapper is released only once the last advisory connection
                                 // has been ended.
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1349,18 +1311,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_ArrowMouseDownDelegate = handler;
                 // ArrowMouseDown helpers and ArrowMouseUp helpers share this list and are told
                 // apart only by which delegate field is set.
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1385,13 +1345,13 @@ namespace SonicClickUltraButton
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
                         // Helpers for ArrowMouseUp have no ArrowMouseDown delegate, so they are
                         // passed over here.
-                        if (helper.m_ArrowMouseDownDelegate != null && ((System.Delegate)helper.m_ArrowMouseDownDelegate).Equals((object)handler))
+                        if (helper.m_ArrowMouseDownDelegate != null && helper.m_ArrowMouseDownDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1415,17 +1375,15 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 // Stores the handler that remove_MouseOut later compares by equality.
                 helper.m_MouseOutDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1448,13 +1406,13 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_MouseOutDelegate != null && ((System.Delegate)helper.m_MouseOutDelegate).Equals((object)handler))
+                        if (helper.m_MouseOutDelegate != null && helper.m_MouseOutDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 // Clears the list reference together with the connection point, so
                                 // that the two fields always return to the state they had before
@@ -1482,18 +1440,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
                 // A new connection is made even if a MouseIn helper with an equal delegate already
                 // exists.
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_MouseInDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1517,7 +1473,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_MouseInDelegate != null && ((System.Delegate)helper.m_MouseInDelegate).Equals((object)handler))
+                        if (helper.m_MouseInDelegate != null && helper.m_MouseInDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -1525,7 +1481,7 @@ namespace SonicClickUltraButton
                             // skipped and four helpers remain advised.
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1549,18 +1505,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_MouseUpDelegate = handler;
                 // Entries are never reordered, only appended here and removed by index in the
                 // remove_ methods.
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1585,13 +1539,13 @@ namespace SonicClickUltraButton
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
                         // First match wins; later helpers with an equal MouseUp delegate stay
                         // registered until further removes.
-                        if (helper.m_MouseUpDelegate != null && ((System.Delegate)helper.m_MouseUpDelegate).Equals((object)handler))
+                        if (helper.m_MouseUpDelegate != null && helper.m_MouseUpDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1616,18 +1570,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 // The delegate field determines which remove_ method can later end this
                 // registration.
                 helper.m_MouseMoveDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1651,13 +1603,13 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_MouseMoveDelegate != null && ((System.Delegate)helper.m_MouseMoveDelegate).Equals((object)handler))
+                        if (helper.m_MouseMoveDelegate != null && helper.m_MouseMoveDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 // Once the list is null, no remove_ call has anything to search
                                 // until an add_ recreates it through Init.
@@ -1683,17 +1635,15 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     // Builds the connection point and list only when none is held.
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_MouseDownDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1716,7 +1666,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_MouseDownDelegate != null && ((System.Delegate)helper.m_MouseDownDelegate).Equals((object)handler))
+                        if (helper.m_MouseDownDelegate != null && helper.m_MouseDownDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             // The cookie identifies this connection to the control; other helpers'
@@ -1724,7 +1674,7 @@ namespace SonicClickUltraButton
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1748,18 +1698,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_KeyUpDelegate = handler;
                 // After this line the registration is complete: the helper is advised, holds its
                 // cookie and delegate, and is listed.
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1783,13 +1731,13 @@ namespace SonicClickUltraButton
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
                         // KeyDown and KeyPress helpers fail the null test here and are skipped.
-                        if (helper.m_KeyUpDelegate != null && ((System.Delegate)helper.m_KeyUpDelegate).Equals((object)handler))
+                        if (helper.m_KeyUpDelegate != null && helper.m_KeyUpDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1813,18 +1761,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
                 // If the connection point was released and rebuilt since an earlier add, this
                 // Advise call goes to the new connection point.
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_KeyPressDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1847,7 +1793,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_KeyPressDelegate != null && ((System.Delegate)helper.m_KeyPressDelegate).Equals((object)handler))
+                        if (helper.m_KeyPressDelegate != null && helper.m_KeyPressDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -1856,7 +1802,7 @@ namespace SonicClickUltraButton
                             // for the KeyDown helper.
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -1880,18 +1826,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 // Only the KeyDown field is set, which keeps this helper invisible to every
                 // remove_ method except remove_KeyDown.
                 helper.m_KeyDownDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1914,13 +1858,13 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_KeyDownDelegate != null && ((System.Delegate)helper.m_KeyDownDelegate).Equals((object)handler))
+                        if (helper.m_KeyDownDelegate != null && helper.m_KeyDownDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 // Together with the line above, this returns the provider to its
                                 // state before any add, ready for Init on the next registration.
@@ -1947,18 +1891,16 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 // Stored on the helper, not on the provider, so each registration carries its own
                 // handler.
                 helper.m_DblClickDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -1982,7 +1924,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_DblClickDelegate != null && ((System.Delegate)helper.m_DblClickDelegate).Equals((object)handler))
+                        if (helper.m_DblClickDelegate != null && helper.m_DblClickDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
@@ -1990,7 +1932,7 @@ namespace SonicClickUltraButton
                             // the list, so the connection point is released.
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
@@ -2015,17 +1957,15 @@ namespace SonicClickUltraButton
             System.Threading.Monitor.Enter(this);
             try
             {
-                if ((object)m_ConnectionPoint == null)
+                if (m_ConnectionPoint == null)
                 {
                     Init();
                 }
                 __SonicClickUltra_SinkHelper helper = new __SonicClickUltra_SinkHelper();
-                int tempInt = default(int);
-                m_ConnectionPoint.Advise((object)helper, out tempInt);
-                helper.m_dwCookie = tempInt;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 // Remove_Click can now find this helper by equality with handler.
                 helper.m_ClickDelegate = handler;
-                m_aEventSinkHelpers.Add((object)helper);
+                m_aEventSinkHelpers.Add(helper);
             }
             finally
             {
@@ -2049,7 +1989,7 @@ namespace SonicClickUltraButton
                     do
                     {
                         __SonicClickUltra_SinkHelper helper = (__SonicClickUltra_SinkHelper)m_aEventSinkHelpers[index];
-                        if (helper.m_ClickDelegate != null && ((System.Delegate)helper.m_ClickDelegate).Equals((object)handler))
+                        if (helper.m_ClickDelegate != null && helper.m_ClickDelegate.Equals(handler))
                         {
                             m_aEventSinkHelpers.RemoveAt(index);
                             // Unadvise ends this helper's connection before the shared connection
@@ -2057,7 +1997,7 @@ namespace SonicClickUltraButton
                             m_ConnectionPoint.Unadvise(helper.m_dwCookie);
                             if (count <= 1)
                             {
-                                System.Runtime.InteropServices.Marshal.ReleaseComObject((object)m_ConnectionPoint);
+                                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                                 m_ConnectionPoint = null;
                                 m_aEventSinkHelpers = null;
                             }
