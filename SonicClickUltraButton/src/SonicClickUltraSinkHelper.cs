@@ -71,69 +71,69 @@ namespace SonicClickUltraButton {
             internal SonicClickUltraButton.__SonicClickUltra_KeyDownEventHandler m_KeyDownDelegate;			
             internal SonicClickUltraButton.__SonicClickUltra_DblClickEventHandler m_DblClickDelegate;			
             internal SonicClickUltraButton.__SonicClickUltra_ClickEventHandler m_ClickDelegate;			
-            public void OLEStartDrag(ref VBRUN.DataObject a, ref int b) {				
+            public void OLEStartDrag(ref VBRUN.DataObject data, ref int allowedEffects) {				
                 if(m_OLEStartDragDelegate != null)					
-                m_OLEStartDragDelegate.Invoke(ref a, ref b);				
+                m_OLEStartDragDelegate.Invoke(ref data, ref allowedEffects);				
                 return;				
             }			
-            public void OLESetData(ref VBRUN.DataObject a, ref short b) {				
+            public void OLESetData(ref VBRUN.DataObject data, ref short dataFormat) {				
                 if(m_OLESetDataDelegate != null)					
-                m_OLESetDataDelegate.Invoke(ref a, ref b);				
+                m_OLESetDataDelegate.Invoke(ref data, ref dataFormat);				
                 return;				
             }			
-            public void OLEGiveFeedback(ref int a, ref bool b) {				
+            public void OLEGiveFeedback(ref int effect, ref bool defaultCursors) {				
                 if(m_OLEGiveFeedbackDelegate != null)					
-                m_OLEGiveFeedbackDelegate.Invoke(ref a, ref b);				
+                m_OLEGiveFeedbackDelegate.Invoke(ref effect, ref defaultCursors);				
                 return;				
             }			
-            public void OLEDragOver(ref VBRUN.DataObject a, ref int b, ref short c, ref short d, ref float e, ref float f, ref short g) {				
+            public void OLEDragOver(ref VBRUN.DataObject data, ref int effect, ref short button, ref short shift, ref float x, ref float y, ref short state) {				
                 if(m_OLEDragOverDelegate != null)					
-                m_OLEDragOverDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g);				
+                m_OLEDragOverDelegate.Invoke(ref data, ref effect, ref button, ref shift, ref x, ref y, ref state);				
                 return;				
             }			
-            public void OLEDragDrop(ref VBRUN.DataObject a, ref int b, ref short c, ref short d, ref float e, ref float f) {				
+            public void OLEDragDrop(ref VBRUN.DataObject data, ref int effect, ref short button, ref short shift, ref float x, ref float y) {				
                 if(m_OLEDragDropDelegate != null)					
-                m_OLEDragDropDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f);				
+                m_OLEDragDropDelegate.Invoke(ref data, ref effect, ref button, ref shift, ref x, ref y);				
                 return;				
             }			
-            public void OLECompleteDrag(ref int a) {				
+            public void OLECompleteDrag(ref int effect) {				
                 if(m_OLECompleteDragDelegate != null)					
-                m_OLECompleteDragDelegate.Invoke(ref a);				
+                m_OLECompleteDragDelegate.Invoke(ref effect);				
                 return;				
             }			
-            public void DrawAfterFinalRender(ref int a, ref int b, ref int c, ref int d, ref int e, ref int f, ref int g, ref int h, ref int i, ref ButtonStatesSC j) {				
+            public void DrawAfterFinalRender(ref int myhDC, ref int x, ref int y, ref int w, ref int h, ref int aL, ref int aT, ref int aR, ref int aB, ref ButtonStatesSC buttonState) {				
                 if(m_DrawAfterFinalRenderDelegate != null)					
-                m_DrawAfterFinalRenderDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g, ref h, ref i, ref j);				
+                m_DrawAfterFinalRenderDelegate.Invoke(ref myhDC, ref x, ref y, ref w, ref h, ref aL, ref aT, ref aR, ref aB, ref buttonState);				
                 return;				
             }			
-            public void DrawBeforeFinalRender(ref int a, ref int b, ref int c, ref int d, ref int e, ref int f, ref int g, ref int h, ref int i, ref ButtonStatesSC j) {				
+            public void DrawBeforeFinalRender(ref int myhDC, ref int x, ref int y, ref int w, ref int h, ref int aL, ref int aT, ref int aR, ref int aB, ref ButtonStatesSC buttonState) {				
                 if(m_DrawBeforeFinalRenderDelegate != null)					
-                m_DrawBeforeFinalRenderDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g, ref h, ref i, ref j);				
+                m_DrawBeforeFinalRenderDelegate.Invoke(ref myhDC, ref x, ref y, ref w, ref h, ref aL, ref aT, ref aR, ref aB, ref buttonState);				
                 return;				
             }			
-            public void DrawAfterIcon(ref int a, ref int b, ref int c, ref int d, ref int e, ref int f, ref int g, ref int h, ref int i, ref ButtonStatesSC j) {				
+            public void DrawAfterIcon(ref int myhDC, ref int x, ref int y, ref int w, ref int h, ref int aL, ref int aT, ref int aR, ref int aB, ref ButtonStatesSC buttonState) {				
                 if(m_DrawAfterIconDelegate != null)					
-                m_DrawAfterIconDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g, ref h, ref i, ref j);				
+                m_DrawAfterIconDelegate.Invoke(ref myhDC, ref x, ref y, ref w, ref h, ref aL, ref aT, ref aR, ref aB, ref buttonState);				
                 return;				
             }			
-            public void DrawBeforeIcon(ref int a, ref int b, ref int c, ref int d, ref int e, ref int f, ref int g, ref int h, ref int i, ref ButtonStatesSC j) {				
+            public void DrawBeforeIcon(ref int myhDC, ref int x, ref int y, ref int w, ref int h, ref int aL, ref int aT, ref int aR, ref int aB, ref ButtonStatesSC buttonState) {				
                 if(m_DrawBeforeIconDelegate != null)					
-                m_DrawBeforeIconDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f, ref g, ref h, ref i, ref j);				
+                m_DrawBeforeIconDelegate.Invoke(ref myhDC, ref x, ref y, ref w, ref h, ref aL, ref aT, ref aR, ref aB, ref buttonState);				
                 return;				
             }			
-            public void DrawBeforeBorder(ref int a, ref int b, ref int c, ref int d, ref int e, ref ButtonStatesSC f) {				
+            public void DrawBeforeBorder(ref int myhDC, ref int x, ref int y, ref int w, ref int h, ref ButtonStatesSC buttonState) {				
                 if(m_DrawBeforeBorderDelegate != null)					
-                m_DrawBeforeBorderDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f);				
+                m_DrawBeforeBorderDelegate.Invoke(ref myhDC, ref x, ref y, ref w, ref h, ref buttonState);				
                 return;				
             }			
-            public void BeforeDraw(ref int a, ref int b, ref int c, ref int d, ref int e, ref ButtonStatesSC f) {				
+            public void BeforeDraw(ref int myhDC, ref int x, ref int y, ref int w, ref int h, ref ButtonStatesSC buttonState) {				
                 if(m_BeforeDrawDelegate != null)					
-                m_BeforeDrawDelegate.Invoke(ref a, ref b, ref c, ref d, ref e, ref f);				
+                m_BeforeDrawDelegate.Invoke(ref myhDC, ref x, ref y, ref w, ref h, ref buttonState);				
                 return;				
             }			
-            public void MouseWheel(ref bool a, ref short b, ref short c, ref int d, ref int e) {				
+            public void MouseWheel(ref bool wheelUp, ref short button, ref short shift, ref int x, ref int y) {				
                 if(m_MouseWheelDelegate != null)					
-                m_MouseWheelDelegate.Invoke(ref a, ref b, ref c, ref d, ref e);				
+                m_MouseWheelDelegate.Invoke(ref wheelUp, ref button, ref shift, ref x, ref y);				
                 return;				
             }			
             public void MiddleDblClick() {				
@@ -156,14 +156,14 @@ namespace SonicClickUltraButton {
                 m_RightClickDelegate.Invoke();				
                 return;				
             }			
-            public void ArrowMouseUp(ref short a, ref short b, ref float c, ref float d) {				
+            public void ArrowMouseUp(ref short button, ref short shift, ref float x, ref float y) {				
                 if(m_ArrowMouseUpDelegate != null)					
-                m_ArrowMouseUpDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                m_ArrowMouseUpDelegate.Invoke(ref button, ref shift, ref x, ref y);				
                 return;				
             }			
-            public void ArrowMouseDown(ref short a, ref short b, ref float c, ref float d) {				
+            public void ArrowMouseDown(ref short button, ref short shift, ref float x, ref float y) {				
                 if(m_ArrowMouseDownDelegate != null)					
-                m_ArrowMouseDownDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                m_ArrowMouseDownDelegate.Invoke(ref button, ref shift, ref x, ref y);				
                 return;				
             }			
             public void MouseOut() {				
@@ -176,34 +176,34 @@ namespace SonicClickUltraButton {
                 m_MouseInDelegate.Invoke();				
                 return;				
             }			
-            public void MouseUp(ref short a, ref short b, ref float c, ref float d) {				
+            public void MouseUp(ref short button, ref short shift, ref float x, ref float y) {				
                 if(m_MouseUpDelegate != null)					
-                m_MouseUpDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                m_MouseUpDelegate.Invoke(ref button, ref shift, ref x, ref y);				
                 return;				
             }			
-            public void MouseMove(ref short a, ref short b, ref float c, ref float d) {				
+            public void MouseMove(ref short button, ref short shift, ref float x, ref float y) {				
                 if(m_MouseMoveDelegate != null)					
-                m_MouseMoveDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                m_MouseMoveDelegate.Invoke(ref button, ref shift, ref x, ref y);				
                 return;				
             }			
-            public void MouseDown(ref short a, ref short b, ref float c, ref float d) {				
+            public void MouseDown(ref short button, ref short shift, ref float x, ref float y) {				
                 if(m_MouseDownDelegate != null)					
-                m_MouseDownDelegate.Invoke(ref a, ref b, ref c, ref d);				
+                m_MouseDownDelegate.Invoke(ref button, ref shift, ref x, ref y);				
                 return;				
             }			
-            public void KeyUp(ref short a, ref short b) {				
+            public void KeyUp(ref short keyCode, ref short shift) {				
                 if(m_KeyUpDelegate != null)					
-                m_KeyUpDelegate.Invoke(ref a, ref b);				
+                m_KeyUpDelegate.Invoke(ref keyCode, ref shift);				
                 return;				
             }			
-            public void KeyPress(ref short a) {				
+            public void KeyPress(ref short keyAscii) {				
                 if(m_KeyPressDelegate != null)					
-                m_KeyPressDelegate.Invoke(ref a);				
+                m_KeyPressDelegate.Invoke(ref keyAscii);				
                 return;				
             }			
-            public void KeyDown(ref short a, ref short b) {				
+            public void KeyDown(ref short keyCode, ref short shift) {				
                 if(m_KeyDownDelegate != null)					
-                m_KeyDownDelegate.Invoke(ref a, ref b);				
+                m_KeyDownDelegate.Invoke(ref keyCode, ref shift);				
                 return;				
             }			
             public void  DblClick() {				
