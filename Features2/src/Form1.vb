@@ -31,11 +31,11 @@ Public Class Form1
         Randomize(Rnd())
 
         ' Give the Mode Items Values by Generating Random Numbers
-        AxSonicClickPro12.ModeValue = CInt(CSng(1 + Int(Rnd() * 30)))
+        AxSonicClickPro12.ModeValue = CInt(1 + Int(Rnd() * 30))
         ' Rnd returns a value below 1, so the first mode button gets 1 to 30 and this one gets 31
         ' to 80; the two ranges never overlap. Each tick reseeds the generator with a value drawn
         ' from the generator itself.
-        AxSonicClickPro13.ModeValue = CInt(CSng(31 + Int(Rnd() * 50)))
+        AxSonicClickPro13.ModeValue = CInt(31 + Int(Rnd() * 50))
 
     End Sub
 
