@@ -18,7 +18,7 @@ namespace AxSonicClickProButton
     using stdole;
     using Font = System.Drawing.Font;
 
-    #pragma warning disable 618 // UCOMIConnectionPoint, as the 002 interop uses it
+    #pragma warning disable 618 // UCOMIConnectionPoint, as the SonicClickUltraButton interop uses it
 
     public class AxHost : Control, ISupportInitialize
     {

@@ -9,7 +9,7 @@ namespace SonicClickUltraButton
     using System;
     using System.Runtime.InteropServices;
 
-    #pragma warning disable 618 // UCOMIConnectionPoint, as the 002 interop uses it
+    #pragma warning disable 618 // UCOMIConnectionPoint, as the SonicClickUltraButton interop uses it
 
     public class SonicClickUltra : SonicClickProButton.SonicClickPro, _SonicClickUltra
     {
